@@ -79,7 +79,7 @@ Partial Class Login
         Me.Login_password.Font = New System.Drawing.Font("Times New Roman", 16.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Login_password.Location = New System.Drawing.Point(14, 294)
         Me.Login_password.Margin = New System.Windows.Forms.Padding(5)
-        Me.Login_password.Multiline = True
+        Me.Login_password.Multiline = False
         Me.Login_password.Name = "Login_password"
         Me.Login_password.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.Login_password.Size = New System.Drawing.Size(419, 39)

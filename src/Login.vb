@@ -35,20 +35,22 @@ Public Class Login
 
                 Dim isValid As Boolean = False
 
-                Dim lastrow As Integer = xlWorksheet.Cells(xlWorksheet.Rows.Count, 3).End(XlDirection.xlUp).Row
+                Try
+                    Dim lastrow As Integer = xlWorksheet.Cells(xlWorksheet.Rows.Count, 3).End(XlDirection.xlUp).Row
 
-                For i As Integer = 2 To lastrow
-                    Dim usercolsave As String = xlWorksheet.Cells(i, 4).Value.ToString()
-                    Dim passcolsave As String = xlWorksheet.Cells(i, 5).Value.ToString()
+                    For i As Integer = 2 To lastrow
+                        Dim usercolsave As String = Convert.ToString(xlWorksheet.Cells(i, 4).Value)
+                        Dim passcolsave As String = Convert.ToString(xlWorksheet.Cells(i, 5).Value)
 
-                    If usercolsave = username AndAlso passcolsave = password Then
-                        isValid = True
-                        Exit For
-                    End If
-                Next
-
-                xlWorkbook.Close(False)
-                xlApp.Quit()
+                        If usercolsave = username AndAlso passcolsave = password Then
+                            isValid = True
+                            Exit For
+                        End If
+                    Next
+                Finally
+                    xlWorkbook.Close(False)
+                    xlApp.Quit()
+                End Try
 
                 If isValid Then
                     MessageBox.Show("Login Successful!")

@@ -23,7 +23,7 @@ Public Class SeeRecords
                 Dim usedRange As Microsoft.Office.Interop.Excel.Range = WS.UsedRange
                 For row As Integer = 2 To usedRange.Rows.Count
                     ' Assuming the ID is in column 1
-                    Cmbrowpick.Items.Add(usedRange.Cells(row, 1).Value)
+                    Cmbrowpick.Items.Add(Convert.ToString(usedRange.Cells(row, 1).Value))
                 Next
 
                 db.Close(False)
@@ -55,14 +55,16 @@ Public Class SeeRecords
 
                 Dim lastRow As Integer = WS.Cells(WS.Rows.Count, 1).End(Microsoft.Office.Interop.Excel.XlDirection.xlUp).Row
 
-                For i As Integer = 1 To lastRow
-                    Dim listItem As New ListViewItem(WS.Cells(i, 1).Value.ToString())
-                    listItem.SubItems.Add(WS.Cells(i, 2).Value.ToString())
-                    listItem.SubItems.Add(WS.Cells(i, 3).Value.ToString())
-                    listItem.SubItems.Add(WS.Cells(i, 4).Value.ToString())
-                    listItem.SubItems.Add(WS.Cells(i, 5).Value.ToString())
+                For i As Integer = 2 To lastRow
+                    Dim listItem As New ListViewItem(Convert.ToString(WS.Cells(i, 1).Value))
+                    listItem.SubItems.Add(Convert.ToString(WS.Cells(i, 2).Value))
+                    listItem.SubItems.Add(Convert.ToString(WS.Cells(i, 3).Value))
+                    listItem.SubItems.Add(Convert.ToString(WS.Cells(i, 4).Value))
+                    listItem.SubItems.Add(Convert.ToString(WS.Cells(i, 5).Value))
                     lv_data.Items.Add(listItem)
                 Next
+                db.Close(False)
+                Excel.Quit()
 
 
             Else
@@ -109,10 +111,10 @@ Public Class SeeRecords
 
                 For row As Integer = 1 To usedRange.Rows.Count
                     If usedRange.Cells(row, 1).Value = pickedLRN Then
-                        Dim listItem As New ListViewItem
+                        Dim listItem As New ListViewItem(pickedLRN)
                         For col As Integer = 2 To usedRange.Columns.Count
 
-                            listItem.SubItems.Add(usedRange.Cells(row, col).Value.ToString())
+                            listItem.SubItems.Add(Convert.ToString(usedRange.Cells(row, col).Value))
                         Next
                         lv_data.Items.Add(listItem)
                         Exit For
@@ -150,13 +152,15 @@ Public Class SeeRecords
                 Dim lastRow As Integer = WS.Cells(WS.Rows.Count, 1).End(Microsoft.Office.Interop.Excel.XlDirection.xlUp).Row
 
                 For i As Integer = 2 To lastRow
-                    Dim listItem As New ListViewItem(WS.Cells(i, 1).Value.ToString())
-                    listItem.SubItems.Add(WS.Cells(i, 2).Value.ToString())
-                    listItem.SubItems.Add(WS.Cells(i, 3).Value.ToString())
-                    listItem.SubItems.Add(WS.Cells(i, 4).Value.ToString())
-                    listItem.SubItems.Add(WS.Cells(i, 5).Value.ToString())
+                    Dim listItem As New ListViewItem(Convert.ToString(WS.Cells(i, 1).Value))
+                    listItem.SubItems.Add(Convert.ToString(WS.Cells(i, 2).Value))
+                    listItem.SubItems.Add(Convert.ToString(WS.Cells(i, 3).Value))
+                    listItem.SubItems.Add(Convert.ToString(WS.Cells(i, 4).Value))
+                    listItem.SubItems.Add(Convert.ToString(WS.Cells(i, 5).Value))
                     lv_data.Items.Add(listItem)
                 Next
+                db.Close(False)
+                Excel.Quit()
 
 
             Else

@@ -61,6 +61,16 @@ Public Class JobTests
         LogIn("juan", "pw1")
     End Sub
 
+    ' A row edited outside the program, above row 3: only its Last Name and First Name cells are filled.
+    Private Sub InsertRowWithBlanks()
+        Using book As New XLWorkbook(Database)
+            Dim row As IXLRow = book.Worksheet(1).Row(3).InsertRowsAbove(1).First()
+            row.Cell(2).SetValue("Reyes")
+            row.Cell(3).SetValue("Ana")
+            book.Save()
+        End Using
+    End Sub
+
     Private Function ListedRows() As IEnumerable(Of String)
         Return Forms.SeeRecords.lv_data.Items.Cast(Of ListViewItem).Select(Function(item) String.Join("|", item.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(cell) cell.Text)))
     End Function
@@ -128,8 +138,11 @@ Public Class JobTests
         Assert.Equal({"Input Password."}, LogIn("juan", ""))
         Assert.Equal({"There's no database. Register first."}, LogIn("juan", "pw1"))
         RegisterStudent("1", "Cruz", "Juan", "juan", "pw1")
+        InsertRowWithBlanks()
         Assert.Equal({"Wrong Username or Password!"}, LogIn("juan", "pw2"))
         Assert.False(Forms.Login_success.Visible)
+        ' A multiline box shows its text in clear, whatever its PasswordChar.
+        Assert.False(Forms.Login.Login_password.Multiline)
     End Sub
 
     <Fact>
@@ -179,27 +192,33 @@ Public Class JobTests
     <Fact>
     Public Sub DisplayRecords_ListsTheWorkbookRows_AndTheirIds()
         LoggedIn()
+        InsertRowWithBlanks()
         Assert.Empty(Click(Forms.Login_success.btn_displayrecords))
         Assert.True(Forms.SeeRecords.Visible)
-        Assert.Equal({"ID|Last Name|First Name|Username|Password", "1|Cruz|Juan|juan|pw1", "2|Santos|Maria|maria|pw2"}, ListedRows())
-        Assert.Equal({"1", "2"}, Forms.SeeRecords.Cmbrowpick.Items.Cast(Of String))
+        Assert.Equal({"1|Cruz|Juan|juan|pw1", "|Reyes|Ana||", "2|Santos|Maria|maria|pw2"}, ListedRows())
+        Assert.Equal({"1", "", "2"}, Forms.SeeRecords.Cmbrowpick.Items.Cast(Of String))
     End Sub
 
     <Fact>
     Public Sub Find_ShowsThePickedRow_OrAnErrorWhenNothingIsPicked()
         LoggedIn()
+        InsertRowWithBlanks()
         Click(Forms.Login_success.btn_displayrecords)
         Assert.StartsWith("ERROR: ", Click(Forms.SeeRecords.Btn_findrow).Single())
+        Forms.SeeRecords.Cmbrowpick.SelectedIndex = 2
+        Assert.Empty(Click(Forms.SeeRecords.Btn_findrow))
+        Assert.Equal({"2|Santos|Maria|maria|pw2"}, ListedRows())
         Forms.SeeRecords.Cmbrowpick.SelectedIndex = 1
         Assert.Empty(Click(Forms.SeeRecords.Btn_findrow))
-        Assert.Equal({"|Santos|Maria|maria|pw2"}, ListedRows())
+        Assert.Equal({"|Reyes|Ana||"}, ListedRows())
     End Sub
 
     <Fact>
     Public Sub Summary_ListsEveryDataRow()
         LoggedIn()
+        InsertRowWithBlanks()
         Click(Forms.Login_success.btn_displayrecords)
         Assert.Empty(Click(Forms.SeeRecords.Btn_summary))
-        Assert.Equal({"1|Cruz|Juan|juan|pw1", "2|Santos|Maria|maria|pw2"}, ListedRows())
+        Assert.Equal({"1|Cruz|Juan|juan|pw1", "|Reyes|Ana||", "2|Santos|Maria|maria|pw2"}, ListedRows())
     End Sub
 End Class
