@@ -21,16 +21,16 @@ Public Class Login_success
             Return
         End If
         Dim excelApp As New Microsoft.Office.Interop.Excel.Application()
-        Dim excwBook As Microsoft.Office.Interop.Excel.Workbook = excelApp.Workbooks.Open(excelFilePath)
-        Dim excwShe As Microsoft.Office.Interop.Excel.Worksheet = CType(excwBook.Sheets(1), Microsoft.Office.Interop.Excel.Worksheet)
+        Dim excelWorkbook As Microsoft.Office.Interop.Excel.Workbook = excelApp.Workbooks.Open(excelFilePath)
+        Dim excelWorksheet As Microsoft.Office.Interop.Excel.Worksheet = CType(excelWorkbook.Sheets(1), Microsoft.Office.Interop.Excel.Worksheet)
 
         ' Finds the last row that has a value in column A, searching up from the sheet's bottom.
         ' Rows whose column A is blank at the end are not exported. Row 1 holds the headers, so a
         ' result of 1 means no data rows.
-        Dim lastRow As Integer = excwShe.Cells(excwShe.Rows.Count, 1).End(Microsoft.Office.Interop.Excel.XlDirection.xlUp).Row
+        Dim lastRow As Integer = excelWorksheet.Cells(excelWorksheet.Rows.Count, 1).End(Microsoft.Office.Interop.Excel.XlDirection.xlUp).Row
         If lastRow = 1 Then
             MessageBox.Show("The Excel file does not contain any data.")
-            excwBook.Close()
+            excelWorkbook.Close()
             excelApp.Quit()
             Return
         End If
@@ -38,9 +38,9 @@ Public Class Login_success
 
         ' Starts at row 2 to skip the header row.
         For i As Integer = 2 To lastRow
-            For j As Integer = 1 To excwShe.Columns.Count
-                If excwShe.Cells(i, j).Value IsNot Nothing Then
-                    dataToDisplay &= excwShe.Cells(i, j).Value.ToString() & vbTab
+            For j As Integer = 1 To excelWorksheet.Columns.Count
+                If excelWorksheet.Cells(i, j).Value IsNot Nothing Then
+                    dataToDisplay &= excelWorksheet.Cells(i, j).Value.ToString() & vbTab
                 Else
                     dataToDisplay &= vbTab
                 End If
@@ -48,7 +48,7 @@ Public Class Login_success
             dataToDisplay &= vbCrLf
         Next
 
-        excwBook.Close()
+        excelWorkbook.Close()
         excelApp.Quit()
 
         If Not String.IsNullOrEmpty(dataToDisplay) Then
